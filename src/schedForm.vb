@@ -1,0 +1,119 @@
+Public Class schedForm
+
+    Private Sub CdpScheduleBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs)
+        Me.Validate()
+        Me.CdpScheduleBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.NewCDPDataSet)
+    End Sub
+
+    Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.CdpScheduleTableAdapter.Fill(Me.NewCDPDataSet.cdpSchedule)
+
+    End Sub
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
+        ' Navigation stays off until Save, keeping the new row current.
+        CdpScheduleBindingSource.AddNew()
+        SUBJECT_CODETextBox.Enabled = True
+        DAYComboBox.Enabled = True
+        TIME_SCHEDULETextBox.Enabled = True
+        SUBJECT_NAMETextBox.Enabled = False
+        btnAdd.Enabled = False
+        btnSave.Enabled = True
+        btnPrev.Enabled = False
+        btnNext.Enabled = False
+
+    End Sub
+
+    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
+        If MessageBox.Show("Do you want to continue to save changes?", "Question", _
+MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question) = DialogResult.Yes Then
+
+
+            ' Validate and EndEdit commit the pending edit or the row from AddNew before
+            ' UpdateAll; otherwise a new row may not be written.
+            Me.Validate()
+            Me.CdpScheduleBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.NewCDPDataSet)
+            MessageBox.Show("Save successful.", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
+
+            SUBJECT_CODETextBox.Enabled = False
+            SUBJECT_NAMETextBox.Enabled = False
+            DAYComboBox.Enabled = False
+            TIME_SCHEDULETextBox.Enabled = False
+
+        End If
+        ' These resets run whatever the answer, so after No or Cancel an unsaved new row stays in
+        ' the list.
+        btnAdd.Enabled = True
+        btnSave.Enabled = False
+        btnPrev.Enabled = True
+        btnNext.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Also fires when navigation rebinds the box. Unknown codes leave the name unchanged.
+    ''' </summary>
+    Private Sub SUBJECT_CODETextBox_TextChanged(sender As Object, e As EventArgs) Handles SUBJECT_CODETextBox.TextChanged
+        If SUBJECT_CODETextBox.Text = "NSTP1" Then
+            SUBJECT_NAMETextBox.Text = "NATIONAL TRAINING SERVICE PROGRAM 1"
+        ElseIf SUBJECT_CODETextBox.Text = "GE101" Then
+            SUBJECT_NAMETextBox.Text = "UNDERSTANDING THE SELF"
+        ElseIf SUBJECT_CODETextBox.Text = "PE4" Then
+            SUBJECT_NAMETextBox.Text = "TEAM SPORTS"
+        ElseIf SUBJECT_CODETextBox.Text = "GE102" Then
+            SUBJECT_NAMETextBox.Text = "READING IN PHILIPPINE HISTORY"
+        ElseIf SUBJECT_CODETextBox.Text = "IT101" Then
+            SUBJECT_NAMETextBox.Text = "INTRODUCTION TO COMPUTING"
+        End If
+    End Sub
+
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        ' A Nothing filter shows all rows again.
+        CdpScheduleBindingSource.Filter = Nothing
+        SUBJECT_CODETextBox.Clear()
+        SUBJECT_NAMETextBox.Clear()
+        txtSearch.Clear()
+        TIME_SCHEDULETextBox.Clear()
+    End Sub
+
+    Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
+        ' Doubling single quotes keeps a typed apostrophe inside the filter's string literal. The
+        ' match is on the whole subject code, not a prefix.
+        CdpScheduleBindingSource.Filter = "SUBJECT_CODE = '" & txtSearch.Text.Replace("'", "''") & "'"
+    End Sub
+
+    Private Sub btnSearchOff_Click(sender As Object, e As EventArgs) Handles btnSearchOff.Click
+        txtSearch.Enabled = False
+        btnSearch.Enabled = False
+    End Sub
+
+    Private Sub btnSearchOn_Click(sender As Object, e As EventArgs) Handles btnSearchOn.Click
+        txtSearch.Enabled = True
+        btnSearch.Enabled = True
+    End Sub
+
+    Private Sub btnRemove_Click(sender As Object, e As EventArgs) Handles btnRemove.Click
+        If MessageBox.Show("Do you want to delete your selection?", "Warning", MessageBoxButtons.YesNo, _
+MessageBoxIcon.Question) = DialogResult.Yes Then
+            ' RemoveCurrent throws when the list has no current row. The row is only marked
+            ' deleted until UpdateAll sends it to the database.
+            CdpScheduleBindingSource.RemoveCurrent()
+            Me.Validate()
+            Me.CdpScheduleBindingSource.EndEdit()
+            Me.TableAdapterManager.UpdateAll(Me.NewCDPDataSet)
+
+            MessageBox.Show("Delete successful.", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+    End Sub
+
+    Private Sub btnNext_Click(sender As Object, e As EventArgs) Handles btnNext.Click
+        ' MoveNext and MovePrevious stop at the ends; they never wrap.
+        CdpScheduleBindingSource.MoveNext()
+    End Sub
+
+    Private Sub btnPrev_Click(sender As Object, e As EventArgs) Handles btnPrev.Click
+        CdpScheduleBindingSource.MovePrevious()
+    End Sub
+
+End Class
