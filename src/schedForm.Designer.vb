@@ -146,6 +146,7 @@ Partial Class schedForm
         '
         'CdpScheduleDataGridView
         '
+        Me.CdpScheduleDataGridView.AllowUserToAddRows = False
         Me.CdpScheduleDataGridView.AutoGenerateColumns = False
         Me.CdpScheduleDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.CdpScheduleDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4})

@@ -11,8 +11,10 @@ Public Class schedForm
 
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
-        ' Navigation stays off until Save, keeping the new row current.
+        ' Navigation stays off until Save, keeping the new row current. Mono's AddNew does not
+        ' move to the new row as .NET's does, so MoveLast does.
         CdpScheduleBindingSource.AddNew()
+        CdpScheduleBindingSource.MoveLast()
         SUBJECT_CODETextBox.Enabled = True
         DAYComboBox.Enabled = True
         TIME_SCHEDULETextBox.Enabled = True

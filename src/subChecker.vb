@@ -31,8 +31,9 @@ Public Class subChecker
 
     Private Sub btnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
         ' AddNew moves the current position to the new row, so the bound controls now edit that
-        ' row.
+        ' row. Mono's BindingSource leaves the position where it was, so MoveLast makes that so.
         Me.CdpCheckerBindingSource.AddNew()
+        Me.CdpCheckerBindingSource.MoveLast()
         Me.btnAdd.Enabled = False
         Me.ACTIVITY_CODETextBox.Enabled = True
         Me.SUBJECT_CODEComboBox.Enabled = True

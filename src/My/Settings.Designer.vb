@@ -47,7 +47,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\newCDP.accdb")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|newCDP.db")>  _
         Public ReadOnly Property newCDPConnectionString() As String
             Get
                 Return CType(Me("newCDPConnectionString"),String)
