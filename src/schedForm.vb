@@ -15,6 +15,9 @@ Public Class schedForm
         ' move to the new row as .NET's does, so MoveLast does.
         CdpScheduleBindingSource.AddNew()
         CdpScheduleBindingSource.MoveLast()
+        ' Mono keeps the previous row's day selected under the blank text, so picking that day
+        ' again would leave the text blank.
+        DAYComboBox.SelectedIndex = -1
         SUBJECT_CODETextBox.Enabled = True
         DAYComboBox.Enabled = True
         TIME_SCHEDULETextBox.Enabled = True
@@ -34,7 +37,11 @@ MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question) = DialogResult.Yes Then
             ' Validate and EndEdit commit the pending edit or the row from AddNew before
             ' UpdateAll; otherwise a new row may not be written.
             Me.Validate()
+            ' .NET's EndEdit also writes the name the code set; Mono's does not.
+            SUBJECT_NAMETextBox.DataBindings(0).WriteValue()
             Me.CdpScheduleBindingSource.EndEdit()
+            ' Mono's grid adds a second line for the committed new row; .NET's does not. A reset redraws it.
+            Me.CdpScheduleBindingSource.ResetBindings(False)
             Me.TableAdapterManager.UpdateAll(Me.NewCDPDataSet)
             MessageBox.Show("Save successful.", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
 

@@ -396,7 +396,7 @@ Partial Class subChecker
         '
         'DEADLINEMonthCalendar
         '
-        Me.DEADLINEMonthCalendar.DataBindings.Add(New System.Windows.Forms.Binding("SelectionStart", Me.CdpCheckerBindingSource, "DEADLINE", True))
+        Me.DEADLINEMonthCalendar.DataBindings.Add(New System.Windows.Forms.Binding("SelectionStart", Me.CdpCheckerBindingSource, "DEADLINE", True) With {.FormattingEnabled = True})
         Me.DEADLINEMonthCalendar.Enabled = False
         Me.DEADLINEMonthCalendar.Location = New System.Drawing.Point(550, 476)
         Me.DEADLINEMonthCalendar.Name = "DEADLINEMonthCalendar"
@@ -460,7 +460,7 @@ Partial Class subChecker
         '
         'SUBMITTED_ONMonthCalendar
         '
-        Me.SUBMITTED_ONMonthCalendar.DataBindings.Add(New System.Windows.Forms.Binding("SelectionStart", Me.CdpCheckerBindingSource, "SUBMITTED_ON", True))
+        Me.SUBMITTED_ONMonthCalendar.DataBindings.Add(New System.Windows.Forms.Binding("SelectionStart", Me.CdpCheckerBindingSource, "SUBMITTED_ON", True) With {.FormattingEnabled = True})
         Me.SUBMITTED_ONMonthCalendar.Enabled = False
         Me.SUBMITTED_ONMonthCalendar.Location = New System.Drawing.Point(783, 476)
         Me.SUBMITTED_ONMonthCalendar.Name = "SUBMITTED_ONMonthCalendar"

@@ -34,6 +34,9 @@ Public Class subChecker
         ' row. Mono's BindingSource leaves the position where it was, so MoveLast makes that so.
         Me.CdpCheckerBindingSource.AddNew()
         Me.CdpCheckerBindingSource.MoveLast()
+        ' Mono keeps the previous row's code selected under the blank text, so picking that code
+        ' again would not fire SelectedIndexChanged.
+        Me.SUBJECT_CODEComboBox.SelectedIndex = -1
         Me.btnAdd.Enabled = False
         Me.ACTIVITY_CODETextBox.Enabled = True
         Me.SUBJECT_CODEComboBox.Enabled = True
@@ -50,7 +53,13 @@ Public Class subChecker
             Me.Validate()
             ' EndEdit commits the pending row, such as the one from AddNew, to the DataTable.
             ' Without it, UpdateAll does not send that row.
+            ' .NET's EndEdit also writes the name the code set and the calendars' dates; Mono's does not.
+            Me.SUBJECT_NAMETextBox.DataBindings(0).WriteValue()
+            Me.DEADLINEMonthCalendar.DataBindings(0).WriteValue()
+            Me.SUBMITTED_ONMonthCalendar.DataBindings(0).WriteValue()
             Me.CdpCheckerBindingSource.EndEdit()
+            ' Mono's grid adds a second line for the committed new row; .NET's does not. A reset redraws it.
+            Me.CdpCheckerBindingSource.ResetBindings(False)
             Me.TableAdapterManager.UpdateAll(Me.NewCDPDataSet)
             MessageBox.Show("Save successful.", "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Me.ACTIVITY_CODETextBox.Enabled = False
