@@ -107,7 +107,11 @@ MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question) = DialogResult.Yes Then
 MessageBoxIcon.Question) = DialogResult.Yes Then
             ' RemoveCurrent throws when the list has no current row. The row is only marked
             ' deleted until UpdateAll sends it to the database.
+            Dim position As Integer = CdpScheduleBindingSource.Position
             CdpScheduleBindingSource.RemoveCurrent()
+            ' Mono's grid moves on a row while its row is removed, so the record after next became
+            ' current; .NET keeps the position, which now holds the next record.
+            CdpScheduleBindingSource.Position = position
             Me.Validate()
             Me.CdpScheduleBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.NewCDPDataSet)

@@ -87,7 +87,11 @@ Public Class subChecker
         If MessageBox.Show("Do you want to delete your selection?", "Warning", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             ' This marks the current row deleted in the DataTable. The following UpdateAll is what
             ' removes it from the database.
+            Dim position As Integer = Me.CdpCheckerBindingSource.Position
             Me.CdpCheckerBindingSource.RemoveCurrent()
+            ' Mono's grid moves on a row while its row is removed, so the record after next became
+            ' current; .NET keeps the position, which now holds the next record.
+            Me.CdpCheckerBindingSource.Position = position
             Me.Validate()
             Me.CdpCheckerBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.NewCDPDataSet)
