@@ -4,38 +4,49 @@ Public Class gmeetForm
     End Sub
 
     ''' <summary>
+    ''' Opens a link in the default browser. On .NET Framework, Process.Start uses the shell for
+    ''' that; Mono's shell cannot open a URL and throws, so on Linux xdg-open does it instead.
+    ''' </summary>
+    Private Sub OpenLink(url As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", url)
+        Else
+            Process.Start(url)
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Runs for btnNSTP because of its Handles clause, not for Button1; Button1 is handled by
     ''' Button1_Click_1.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnNSTP.Click
-        ' On .NET Framework, Process.Start uses the shell, so a URL opens in the default browser.
-        Process.Start("https://meet.google.com/aaa-bbbb-ccc")
+        OpenLink("https://meet.google.com/aaa-bbbb-ccc")
     End Sub
 
     ''' <summary>
     ''' Runs for btnGE101; Button2 is handled by Button2_Click_1.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnGE101.Click
-        Process.Start("https://meet.google.com/ddd-eeee-fff")
+        OpenLink("https://meet.google.com/ddd-eeee-fff")
     End Sub
 
     Private Sub btnIT101_Click(sender As Object, e As EventArgs) Handles btnIT101.Click
-        Process.Start("https://meet.google.com/ggg-hhhh-iii")
+        OpenLink("https://meet.google.com/ggg-hhhh-iii")
     End Sub
 
     Private Sub btnPE4_Click(sender As Object, e As EventArgs) Handles btnPE4.Click
-        Process.Start("https://meet.google.com/jjj-kkkk-lll")
+        OpenLink("https://meet.google.com/jjj-kkkk-lll")
     End Sub
 
     Private Sub btnGE102_Click(sender As Object, e As EventArgs) Handles btnGE102.Click
-        Process.Start("https://meet.google.com/mmm-nnnn-ooo")
+        OpenLink("https://meet.google.com/mmm-nnnn-ooo")
     End Sub
 
     Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
-        Process.Start("https://portfolio.example/cdportfolio")
+        OpenLink("https://portfolio.example/cdportfolio")
     End Sub
 
     Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles Button2.Click
-        Process.Start("https://school.example")
+        OpenLink("https://school.example")
     End Sub
 End Class
