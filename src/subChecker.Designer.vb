@@ -396,6 +396,7 @@ Partial Class subChecker
         '
         'DEADLINEMonthCalendar
         '
+        ' Mono's Binding drops the formattingEnabled argument, so the property sets it here and below.
         Me.DEADLINEMonthCalendar.DataBindings.Add(New System.Windows.Forms.Binding("SelectionStart", Me.CdpCheckerBindingSource, "DEADLINE", True) With {.FormattingEnabled = True})
         Me.DEADLINEMonthCalendar.Enabled = False
         Me.DEADLINEMonthCalendar.Location = New System.Drawing.Point(550, 476)

@@ -51,12 +51,12 @@ Public Class subChecker
         ' fall through to the Add/Save reset below.
         If MessageBox.Show("Do you want to continue to save changes?", "Question", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question) = DialogResult.Yes Then
             Me.Validate()
-            ' EndEdit commits the pending row, such as the one from AddNew, to the DataTable.
-            ' Without it, UpdateAll does not send that row.
             ' .NET's EndEdit also writes the name the code set and the calendars' dates; Mono's does not.
             Me.SUBJECT_NAMETextBox.DataBindings(0).WriteValue()
             Me.DEADLINEMonthCalendar.DataBindings(0).WriteValue()
             Me.SUBMITTED_ONMonthCalendar.DataBindings(0).WriteValue()
+            ' EndEdit commits the pending row, such as the one from AddNew, to the DataTable.
+            ' Without it, UpdateAll does not send that row.
             Me.CdpCheckerBindingSource.EndEdit()
             ' Mono's grid adds a second line for the committed new row; .NET's does not. A reset redraws it.
             Me.CdpCheckerBindingSource.ResetBindings(False)
