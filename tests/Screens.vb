@@ -37,8 +37,7 @@ Friend Module Screens
     ''' <summary>Starts the main window and opens the screen behind one of its menu buttons.</summary>
     Friend Function Open(Of T As Form)(main As SolriNia.Form1, menuButton As Button) As T
         main.Show()
-        main.btnSC.Focus()
-        menuButton.PerformClick()
+        Click(menuButton)
         Application.DoEvents()
         Return CType(main.panelChange.Controls(0), T)
     End Function
