@@ -87,9 +87,14 @@ MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question) = DialogResult.Yes Then
     End Sub
 
     Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
+        ' .NET moves a position past the rows the filter keeps to the last of them; Mono keeps it and
+        ' then fails on it. Filtering from the first row and putting the position back gives .NET's.
+        Dim position As Integer = CdpScheduleBindingSource.Position
+        CdpScheduleBindingSource.MoveFirst()
         ' Doubling single quotes keeps a typed apostrophe inside the filter's string literal. The
         ' match is on the whole subject code, not a prefix.
         CdpScheduleBindingSource.Filter = "SUBJECT_CODE = '" & txtSearch.Text.Replace("'", "''") & "'"
+        CdpScheduleBindingSource.Position = position
     End Sub
 
     Private Sub btnSearchOff_Click(sender As Object, e As EventArgs) Handles btnSearchOff.Click

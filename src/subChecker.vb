@@ -109,7 +109,12 @@ Public Class subChecker
     End Sub
 
     Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
+        ' .NET moves a position past the rows the filter keeps to the last of them; Mono keeps it and
+        ' then fails on it. Filtering from the first row and putting the position back gives .NET's.
+        Dim position As Integer = Me.CdpCheckerBindingSource.Position
+        Me.CdpCheckerBindingSource.MoveFirst()
         Me.CdpCheckerBindingSource.Filter = "SUBJECT_CODE = '" & searchBox.Text & "'"
+        Me.CdpCheckerBindingSource.Position = position
     End Sub
 
     Private Sub btnOff_Click(sender As Object, e As EventArgs) Handles btnOff.Click

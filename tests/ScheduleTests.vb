@@ -112,4 +112,23 @@ Public Class ScheduleTests
             Assert.Equal({"", "", "", ""}, {screen.SUBJECT_CODETextBox.Text, screen.SUBJECT_NAMETextBox.Text, screen.txtSearch.Text, screen.TIME_SCHEDULETextBox.Text})
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SearchFromTheLastRecordShowsAMatchAndNavigationGoesOn()
+        Using main As New SolriNia.Form1()
+            Dim screen = OpenWithThreeSubjects(main)
+            Click(screen.btnNext)
+            Click(screen.btnNext)
+            Click(screen.btnSearchOn)
+            Type(screen.txtSearch, "GE101")
+            Click(screen.btnSearch)
+            Assert.Equal(1, screen.CdpScheduleDataGridView.Rows.Count)
+            Assert.Equal("GE101", screen.SUBJECT_CODETextBox.Text)
+            Click(screen.btnPrev)
+            Click(screen.btnNext)
+            Assert.Equal("GE101", screen.SUBJECT_CODETextBox.Text)
+            Click(screen.Button2)
+            Assert.Equal(3, screen.CdpScheduleDataGridView.Rows.Count)
+        End Using
+    End Sub
 End Class

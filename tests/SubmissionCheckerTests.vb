@@ -129,4 +129,24 @@ Public Class SubmissionCheckerTests
             Assert.Equal(3, screen.CdpCheckerDataGridView.Rows.Count)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SearchFromTheLastRecordShowsAMatchAndNavigationGoesOn()
+        Using main As New SolriNia.Form1()
+            Dim screen = OpenWithThreeRecords(main)
+            Click(screen.btnOn)
+            Click(screen.btnNext)
+            Click(screen.btnNext)
+            Click(screen.btnSearchOn)
+            screen.searchBox.SelectedItem = "GE101"
+            Click(screen.btnSearch)
+            Assert.Equal(1, screen.CdpCheckerDataGridView.Rows.Count)
+            Assert.Equal({"A2", "GE101"}, {screen.ACTIVITY_CODETextBox.Text, screen.SUBJECT_CODEComboBox.Text})
+            Click(screen.btnPrev)
+            Click(screen.btnNext)
+            Assert.Equal("A2", screen.ACTIVITY_CODETextBox.Text)
+            Click(screen.Button2)
+            Assert.Equal(3, screen.CdpCheckerDataGridView.Rows.Count)
+        End Using
+    End Sub
 End Class
