@@ -49,14 +49,12 @@ MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question) = DialogResult.Yes Then
             SUBJECT_NAMETextBox.Enabled = False
             DAYComboBox.Enabled = False
             TIME_SCHEDULETextBox.Enabled = False
-
+            ' Only Yes ends Add; after No or Cancel the new row can still be saved.
+            btnAdd.Enabled = True
+            btnSave.Enabled = False
+            btnPrev.Enabled = True
+            btnNext.Enabled = True
         End If
-        ' These resets run whatever the answer, so after No or Cancel an unsaved new row stays in
-        ' the list.
-        btnAdd.Enabled = True
-        btnSave.Enabled = False
-        btnPrev.Enabled = True
-        btnNext.Enabled = True
     End Sub
 
     ''' <summary>
@@ -108,10 +106,10 @@ MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question) = DialogResult.Yes Then
     End Sub
 
     Private Sub btnRemove_Click(sender As Object, e As EventArgs) Handles btnRemove.Click
-        If MessageBox.Show("Do you want to delete your selection?", "Warning", MessageBoxButtons.YesNo, _
+        ' RemoveCurrent throws when the list has no current row, so an empty list asks nothing.
+        If CdpScheduleBindingSource.Current IsNot Nothing AndAlso MessageBox.Show("Do you want to delete your selection?", "Warning", MessageBoxButtons.YesNo, _
 MessageBoxIcon.Question) = DialogResult.Yes Then
-            ' RemoveCurrent throws when the list has no current row. The row is only marked
-            ' deleted until UpdateAll sends it to the database.
+            ' The row is only marked deleted until UpdateAll sends it to the database.
             Dim position As Integer = CdpScheduleBindingSource.Position
             CdpScheduleBindingSource.RemoveCurrent()
             ' Mono's grid moves on a row while its row is removed, so the record after next became

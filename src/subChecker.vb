@@ -47,8 +47,7 @@ Public Class subChecker
     End Sub
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
-        ' Only Yes saves. No and Cancel skip the save and leave the edit fields enabled, but still
-        ' fall through to the Add/Save reset below.
+        ' Only Yes saves and ends the edit. No and Cancel leave the fields and buttons as they are.
         If MessageBox.Show("Do you want to continue to save changes?", "Question", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question) = DialogResult.Yes Then
             Me.Validate()
             ' .NET's EndEdit also writes the name the code set and the calendars' dates; Mono's does not.
@@ -67,11 +66,9 @@ Public Class subChecker
             Me.ACTIVITY_NAMETextBox.Enabled = False
             Me.DEADLINEMonthCalendar.Enabled = False
             Me.SUBMITTED_ONMonthCalendar.Enabled = False
-
-
+            Me.btnAdd.Enabled = True
+            Me.btnSave.Enabled = False
         End If
-        Me.btnAdd.Enabled = True
-        Me.btnSave.Enabled = False
     End Sub
 
     Private Sub btnPrev_Click(sender As Object, e As EventArgs) Handles btnPrev.Click
@@ -83,8 +80,8 @@ Public Class subChecker
     End Sub
 
     Private Sub btnRemove_Click(sender As Object, e As EventArgs) Handles btnRemove.Click
-
-        If MessageBox.Show("Do you want to delete your selection?", "Warning", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+        ' RemoveCurrent throws when the list has no current row, so an empty list asks nothing.
+        If Me.CdpCheckerBindingSource.Current IsNot Nothing AndAlso MessageBox.Show("Do you want to delete your selection?", "Warning", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             ' This marks the current row deleted in the DataTable. The following UpdateAll is what
             ' removes it from the database.
             Dim position As Integer = Me.CdpCheckerBindingSource.Position

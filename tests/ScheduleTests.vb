@@ -39,15 +39,17 @@ Public Class ScheduleTests
     End Sub
 
     <Fact>
-    Public Sub SaveWritesNothingOnNoAndResetsTheButtons()
+    Public Sub SaveWritesNothingOnNoAndKeepsTheNewRecordToSaveLater()
         Using main As New SolriNia.Form1()
             Dim screen = OpenWithThreeSubjects(main)
             Click(screen.btnAdd)
             Type(screen.SUBJECT_CODETextBox, "IT101")
             Assert.Equal({"Question"}, Click(screen.btnSave, DialogResult.No))
             Assert.Equal(3, Rows(Scheduled).Length)
-            Assert.True(screen.btnAdd.Enabled AndAlso screen.btnPrev.Enabled AndAlso screen.btnNext.Enabled)
-            Assert.False(screen.btnSave.Enabled)
+            Assert.False(screen.btnAdd.Enabled OrElse screen.btnPrev.Enabled OrElse screen.btnNext.Enabled)
+            Assert.True(screen.btnSave.Enabled AndAlso screen.SUBJECT_CODETextBox.Enabled)
+            Click(screen.btnSave, DialogResult.Yes, DialogResult.OK)
+            Assert.Contains("IT101|INTRODUCTION TO COMPUTING||", Rows(Scheduled))
         End Using
     End Sub
 
@@ -70,6 +72,12 @@ Public Class ScheduleTests
             Assert.Equal({"Warning", "Information"}, Click(screen.btnRemove, DialogResult.Yes, DialogResult.OK))
             Assert.Equal({"GE102|READING IN PHILIPPINE HISTORY|WEDNESDAY|1:00-3:00", "PE4|TEAM SPORTS|MONDAY|8:00-10:00"}, Rows(Scheduled))
             Assert.Equal("GE102", screen.SUBJECT_CODETextBox.Text)
+
+            Click(screen.btnSearchOn)
+            Type(screen.txtSearch, "IT101")
+            Click(screen.btnSearch)
+            Assert.Empty(Click(screen.btnRemove, DialogResult.Yes, DialogResult.OK))
+            Assert.Equal(2, Rows(Scheduled).Length)
         End Using
     End Sub
 

@@ -41,16 +41,15 @@ Public Class SubmissionCheckerTests
     End Sub
 
     <Fact>
-    Public Sub SaveWritesNothingOnCancelButStillResetsAddAndSave()
+    Public Sub SaveWritesNothingOnCancelAndKeepsTheEditOpen()
         Using main As New SolriNia.Form1()
             Dim screen = OpenWithThreeRecords(main)
             Click(screen.btnAdd)
             Type(screen.ACTIVITY_CODETextBox, "A4")
             Assert.Equal({"Question"}, Click(screen.btnSave, DialogResult.Cancel))
             Assert.Equal(3, Rows(Checked).Length)
-            Assert.True(screen.ACTIVITY_CODETextBox.Enabled)
-            Assert.True(screen.btnAdd.Enabled)
-            Assert.False(screen.btnSave.Enabled)
+            Assert.True(screen.ACTIVITY_CODETextBox.Enabled AndAlso screen.btnSave.Enabled)
+            Assert.False(screen.btnAdd.Enabled)
         End Using
     End Sub
 
