@@ -1,6 +1,6 @@
 Public Class Form1
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnSC.Click
+    Private Sub btnSC_Click(sender As Object, e As EventArgs) Handles btnSC.Click
         switchPanel(subChecker)
 
     End Sub

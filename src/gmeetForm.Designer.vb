@@ -23,8 +23,8 @@ Partial Class gmeetForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btnSchool = New System.Windows.Forms.Button()
+        Me.btnPortfolio = New System.Windows.Forms.Button()
         Me.btnIT101 = New System.Windows.Forms.Button()
         Me.btnPE4 = New System.Windows.Forms.Button()
         Me.btnGE102 = New System.Windows.Forms.Button()
@@ -45,39 +45,39 @@ Partial Class gmeetForm
         Me.Label1.TabIndex = 18
         Me.Label1.Text = "GOOGLE MEET LINKS"
         '
-        'Button2
+        'btnSchool
         '
-        Me.Button2.BackColor = System.Drawing.Color.SlateBlue
-        Me.Button2.FlatAppearance.BorderSize = 0
-        Me.Button2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button2.Font = New System.Drawing.Font("Roboto Bk", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button2.ForeColor = System.Drawing.Color.White
-        Me.Button2.Image = My.Resources.Resources.sjblogo12
-        Me.Button2.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Button2.Location = New System.Drawing.Point(834, 531)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(175, 145)
-        Me.Button2.TabIndex = 25
-        Me.Button2.Text = "NORTH HILL" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "ACADEMY"
-        Me.Button2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.Button2.UseVisualStyleBackColor = False
+        Me.btnSchool.BackColor = System.Drawing.Color.SlateBlue
+        Me.btnSchool.FlatAppearance.BorderSize = 0
+        Me.btnSchool.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnSchool.Font = New System.Drawing.Font("Roboto Bk", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnSchool.ForeColor = System.Drawing.Color.White
+        Me.btnSchool.Image = My.Resources.Resources.sjblogo12
+        Me.btnSchool.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnSchool.Location = New System.Drawing.Point(834, 531)
+        Me.btnSchool.Name = "btnSchool"
+        Me.btnSchool.Size = New System.Drawing.Size(175, 145)
+        Me.btnSchool.TabIndex = 25
+        Me.btnSchool.Text = "NORTH HILL" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "ACADEMY"
+        Me.btnSchool.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.btnSchool.UseVisualStyleBackColor = False
         '
-        'Button1
+        'btnPortfolio
         '
-        Me.Button1.BackColor = System.Drawing.Color.OrangeRed
-        Me.Button1.FlatAppearance.BorderSize = 0
-        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button1.Font = New System.Drawing.Font("Roboto Bk", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.ForeColor = System.Drawing.Color.White
-        Me.Button1.Image = My.Resources.Resources.cdplogo
-        Me.Button1.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Button1.Location = New System.Drawing.Point(651, 531)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(175, 145)
-        Me.Button1.TabIndex = 24
-        Me.Button1.Text = "CDP PORTFOLIO"
-        Me.Button1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.btnPortfolio.BackColor = System.Drawing.Color.OrangeRed
+        Me.btnPortfolio.FlatAppearance.BorderSize = 0
+        Me.btnPortfolio.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnPortfolio.Font = New System.Drawing.Font("Roboto Bk", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnPortfolio.ForeColor = System.Drawing.Color.White
+        Me.btnPortfolio.Image = My.Resources.Resources.cdplogo
+        Me.btnPortfolio.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnPortfolio.Location = New System.Drawing.Point(651, 531)
+        Me.btnPortfolio.Name = "btnPortfolio"
+        Me.btnPortfolio.Size = New System.Drawing.Size(175, 145)
+        Me.btnPortfolio.TabIndex = 24
+        Me.btnPortfolio.Text = "CDP PORTFOLIO"
+        Me.btnPortfolio.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.btnPortfolio.UseVisualStyleBackColor = False
         '
         'btnIT101
         '
@@ -182,8 +182,8 @@ Partial Class gmeetForm
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(252, Byte), Integer), CType(CType(154, Byte), Integer), CType(CType(29, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(1021, 696)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnSchool)
+        Me.Controls.Add(Me.btnPortfolio)
         Me.Controls.Add(Me.btnIT101)
         Me.Controls.Add(Me.btnPE4)
         Me.Controls.Add(Me.btnGE102)
@@ -207,6 +207,6 @@ Partial Class gmeetForm
     Friend WithEvents btnGE102 As Button
     Friend WithEvents btnPE4 As Button
     Friend WithEvents btnIT101 As Button
-    Friend WithEvents Button1 As Button
-    Friend WithEvents Button2 As Button
+    Friend WithEvents btnPortfolio As Button
+    Friend WithEvents btnSchool As Button
 End Class

@@ -15,18 +15,11 @@ Public Class gmeetForm
         End If
     End Sub
 
-    ''' <summary>
-    ''' Runs for btnNSTP because of its Handles clause, not for Button1; Button1 is handled by
-    ''' Button1_Click_1.
-    ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnNSTP.Click
+    Private Sub btnNSTP_Click(sender As Object, e As EventArgs) Handles btnNSTP.Click
         OpenLink("https://meet.google.com/aaa-bbbb-ccc")
     End Sub
 
-    ''' <summary>
-    ''' Runs for btnGE101; Button2 is handled by Button2_Click_1.
-    ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnGE101.Click
+    Private Sub btnGE101_Click(sender As Object, e As EventArgs) Handles btnGE101.Click
         OpenLink("https://meet.google.com/ddd-eeee-fff")
     End Sub
 
@@ -42,11 +35,11 @@ Public Class gmeetForm
         OpenLink("https://meet.google.com/mmm-nnnn-ooo")
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub btnPortfolio_Click(sender As Object, e As EventArgs) Handles btnPortfolio.Click
         OpenLink("https://portfolio.example/cdportfolio")
     End Sub
 
-    Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub btnSchool_Click(sender As Object, e As EventArgs) Handles btnSchool.Click
         OpenLink("https://school.example")
     End Sub
 End Class

@@ -49,7 +49,7 @@ Partial Class schedForm
         Me.btnAdd = New System.Windows.Forms.Button()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.Label3 = New System.Windows.Forms.Label()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.btnRefresh = New System.Windows.Forms.Button()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.btnSearchOn = New System.Windows.Forms.Button()
         Me.btnSearchOff = New System.Windows.Forms.Button()
@@ -312,16 +312,16 @@ Partial Class schedForm
         Me.Label3.TabIndex = 28
         Me.Label3.Text = "REFRESH:"
         '
-        'Button2
+        'btnRefresh
         '
-        Me.Button2.FlatAppearance.BorderSize = 0
-        Me.Button2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button2.Image = Global.SolriNia.My.Resources.Resources.refresh1
-        Me.Button2.Location = New System.Drawing.Point(963, 641)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(46, 43)
-        Me.Button2.TabIndex = 27
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnRefresh.FlatAppearance.BorderSize = 0
+        Me.btnRefresh.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnRefresh.Image = Global.SolriNia.My.Resources.Resources.refresh1
+        Me.btnRefresh.Location = New System.Drawing.Point(963, 641)
+        Me.btnRefresh.Name = "btnRefresh"
+        Me.btnRefresh.Size = New System.Drawing.Size(46, 43)
+        Me.btnRefresh.TabIndex = 27
+        Me.btnRefresh.UseVisualStyleBackColor = True
         '
         'Label4
         '
@@ -401,7 +401,7 @@ Partial Class schedForm
         Me.Controls.Add(Label2)
         Me.Controls.Add(Me.btnSearch)
         Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.btnRefresh)
         Me.Controls.Add(Me.DAYComboBox)
         Me.Controls.Add(Me.SUBJECT_CODETextBox)
         Me.Controls.Add(Me.PictureBox2)
@@ -453,7 +453,7 @@ Partial Class schedForm
     Friend WithEvents SUBJECT_CODETextBox As System.Windows.Forms.TextBox
     Friend WithEvents DAYComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents btnRefresh As System.Windows.Forms.Button
     Friend WithEvents Label4 As Label
     Friend WithEvents btnSearchOn As Button
     Friend WithEvents btnSearchOff As Button

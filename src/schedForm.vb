@@ -6,11 +6,11 @@ Public Class schedForm
         Me.TableAdapterManager.UpdateAll(Me.NewCDPDataSet)
     End Sub
 
-    Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub schedForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.CdpScheduleTableAdapter.Fill(Me.NewCDPDataSet.cdpSchedule)
 
     End Sub
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
+    Private Sub btnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
         ' Navigation stays off until Save, keeping the new row current. Mono's AddNew does not
         ' move to the new row as .NET's does, so MoveLast does.
         CdpScheduleBindingSource.AddNew()
@@ -75,7 +75,7 @@ MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question) = DialogResult.Yes Then
     End Sub
 
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub btnRefresh_Click(sender As Object, e As EventArgs) Handles btnRefresh.Click
         ' A Nothing filter shows all rows again.
         CdpScheduleBindingSource.Filter = Nothing
         SUBJECT_CODETextBox.Clear()

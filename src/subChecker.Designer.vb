@@ -45,7 +45,7 @@ Partial Class subChecker
         Me.btnUpdate = New System.Windows.Forms.Button()
         Me.btnSearchOn = New System.Windows.Forms.Button()
         Me.btnSearchOff = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.btnRefresh = New System.Windows.Forms.Button()
         Me.btnOn = New System.Windows.Forms.Button()
         Me.btnOff = New System.Windows.Forms.Button()
         Me.btnNext = New System.Windows.Forms.Button()
@@ -63,7 +63,7 @@ Partial Class subChecker
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.CdpCheckerDataGridView = New System.Windows.Forms.DataGridView()
         Me.SUBMITTED_ONMonthCalendar = New System.Windows.Forms.MonthCalendar()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btnUpdateOff = New System.Windows.Forms.Button()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
         ACTIVITY_CODELabel = New System.Windows.Forms.Label()
@@ -291,16 +291,16 @@ Partial Class subChecker
         Me.btnSearchOff.TabIndex = 27
         Me.btnSearchOff.UseVisualStyleBackColor = True
         '
-        'Button2
+        'btnRefresh
         '
-        Me.Button2.FlatAppearance.BorderSize = 0
-        Me.Button2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button2.Image = My.Resources.Resources.refresh1
-        Me.Button2.Location = New System.Drawing.Point(963, 644)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(46, 43)
-        Me.Button2.TabIndex = 25
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnRefresh.FlatAppearance.BorderSize = 0
+        Me.btnRefresh.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnRefresh.Image = My.Resources.Resources.refresh1
+        Me.btnRefresh.Location = New System.Drawing.Point(963, 644)
+        Me.btnRefresh.Name = "btnRefresh"
+        Me.btnRefresh.Size = New System.Drawing.Size(46, 43)
+        Me.btnRefresh.TabIndex = 25
+        Me.btnRefresh.UseVisualStyleBackColor = True
         '
         'btnOn
         '
@@ -467,16 +467,16 @@ Partial Class subChecker
         Me.SUBMITTED_ONMonthCalendar.Name = "SUBMITTED_ONMonthCalendar"
         Me.SUBMITTED_ONMonthCalendar.TabIndex = 33
         '
-        'Button1
+        'btnUpdateOff
         '
-        Me.Button1.FlatAppearance.BorderSize = 0
-        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button1.Image = My.Resources.Resources.update
-        Me.Button1.Location = New System.Drawing.Point(429, 473)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(59, 57)
-        Me.Button1.TabIndex = 34
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnUpdateOff.FlatAppearance.BorderSize = 0
+        Me.btnUpdateOff.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnUpdateOff.Image = My.Resources.Resources.update
+        Me.btnUpdateOff.Location = New System.Drawing.Point(429, 473)
+        Me.btnUpdateOff.Name = "btnUpdateOff"
+        Me.btnUpdateOff.Size = New System.Drawing.Size(59, 57)
+        Me.btnUpdateOff.TabIndex = 34
+        Me.btnUpdateOff.UseVisualStyleBackColor = True
         '
         'Label5
         '
@@ -508,7 +508,7 @@ Partial Class subChecker
         Me.ClientSize = New System.Drawing.Size(1021, 696)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Label5)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnUpdateOff)
         Me.Controls.Add(Me.SUBMITTED_ONMonthCalendar)
         Me.Controls.Add(Me.DEADLINEMonthCalendar)
         Me.Controls.Add(Me.SUBJECT_NAMETextBox)
@@ -517,7 +517,7 @@ Partial Class subChecker
         Me.Controls.Add(Me.btnSearchOn)
         Me.Controls.Add(Me.btnSearchOff)
         Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.btnRefresh)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.btnOn)
         Me.Controls.Add(Me.btnOff)
@@ -570,7 +570,7 @@ Partial Class subChecker
     Friend WithEvents btnOff As Button
     Friend WithEvents btnOn As Button
     Friend WithEvents Label2 As Label
-    Friend WithEvents Button2 As Button
+    Friend WithEvents btnRefresh As Button
     Friend WithEvents Label3 As Label
     Friend WithEvents Label4 As Label
     Friend WithEvents btnSearchOn As Button
@@ -586,7 +586,7 @@ Partial Class subChecker
     Friend WithEvents DataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
     Friend WithEvents CdpCheckerDataGridView As DataGridView
     Friend WithEvents SUBMITTED_ONMonthCalendar As MonthCalendar
-    Friend WithEvents Button1 As Button
+    Friend WithEvents btnUpdateOff As Button
     Friend WithEvents Label5 As Label
     Friend WithEvents Label6 As Label
 End Class

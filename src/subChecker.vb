@@ -126,7 +126,7 @@ Public Class subChecker
         Me.btnNext.Enabled = True
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub btnRefresh_Click(sender As Object, e As EventArgs) Handles btnRefresh.Click
         Me.CdpCheckerBindingSource.Filter = Nothing
         Me.SUBJECT_NAMETextBox.Clear()
         Me.ACTIVITY_CODETextBox.Clear()
@@ -156,7 +156,7 @@ Public Class subChecker
     ''' <summary>
     ''' This only locks the fields again and does not undo edits already made to the current row.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub btnUpdateOff_Click(sender As Object, e As EventArgs) Handles btnUpdateOff.Click
         Me.btnSave.Enabled = False
         Me.SUBMITTED_ONMonthCalendar.Enabled = False
         Me.ACTIVITY_NAMETextBox.Enabled = False

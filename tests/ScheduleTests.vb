@@ -115,7 +115,7 @@ Public Class ScheduleTests
             Click(screen.btnSearchOff)
             Assert.False(screen.txtSearch.Enabled OrElse screen.btnSearch.Enabled)
 
-            Click(screen.Button2)
+            Click(screen.btnRefresh)
             Assert.Equal(3, screen.CdpScheduleDataGridView.Rows.Count)
             Assert.Equal({"", "", "", ""}, {screen.SUBJECT_CODETextBox.Text, screen.SUBJECT_NAMETextBox.Text, screen.txtSearch.Text, screen.TIME_SCHEDULETextBox.Text})
         End Using
@@ -135,7 +135,7 @@ Public Class ScheduleTests
             Click(screen.btnPrev)
             Click(screen.btnNext)
             Assert.Equal("GE101", screen.SUBJECT_CODETextBox.Text)
-            Click(screen.Button2)
+            Click(screen.btnRefresh)
             Assert.Equal(3, screen.CdpScheduleDataGridView.Rows.Count)
         End Using
     End Sub

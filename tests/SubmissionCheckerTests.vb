@@ -78,7 +78,7 @@ Public Class SubmissionCheckerTests
             Assert.Equal("A1|PE4|TEAM SPORTS|Essay, final|2026-12-20|2026-12-19", Rows(Checked)(0))
 
             Click(screen.btnUpdate)
-            Click(screen.Button1)
+            Click(screen.btnUpdateOff)
             Assert.False(screen.ACTIVITY_NAMETextBox.Enabled OrElse screen.SUBMITTED_ONMonthCalendar.Enabled OrElse screen.btnSave.Enabled)
         End Using
     End Sub
@@ -124,7 +124,7 @@ Public Class SubmissionCheckerTests
             Assert.Equal("A2", screen.ACTIVITY_CODETextBox.Text)
             Click(screen.btnSearchOff)
             Assert.False(screen.searchBox.Enabled OrElse screen.btnSearch.Enabled)
-            Click(screen.Button2)
+            Click(screen.btnRefresh)
             Assert.Equal(3, screen.CdpCheckerDataGridView.Rows.Count)
         End Using
     End Sub
@@ -144,7 +144,7 @@ Public Class SubmissionCheckerTests
             Click(screen.btnPrev)
             Click(screen.btnNext)
             Assert.Equal("A2", screen.ACTIVITY_CODETextBox.Text)
-            Click(screen.Button2)
+            Click(screen.btnRefresh)
             Assert.Equal(3, screen.CdpCheckerDataGridView.Rows.Count)
         End Using
     End Sub
